@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits SlideUI.UIForm
+
+    Friend WithEvents UiPages1 As SlideUI.UIPages
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents UiList1 As SlideUI.UIList
+    Friend WithEvents UiListItem1 As SlideUI.UIListItem
+    Friend WithEvents UiListItem2 As SlideUI.UIListItem
+    Friend WithEvents UiListItem11 As SlideUI.UIListItem
+    Friend WithEvents UiListItem10 As SlideUI.UIListItem
+    Friend WithEvents UiListItem9 As SlideUI.UIListItem
+    Friend WithEvents UiListItem8 As SlideUI.UIListItem
+    Friend WithEvents UiListItem7 As SlideUI.UIListItem
+    Friend WithEvents UiListItem6 As SlideUI.UIListItem
+    Friend WithEvents UiListItem5 As SlideUI.UIListItem
+    Friend WithEvents UiListItem4 As SlideUI.UIListItem
+    Friend WithEvents UiListItem3 As SlideUI.UIListItem
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents UiRadioButton1 As SlideUI.UIRadioButton
+    Friend WithEvents UiRadioButton5 As SlideUI.UIRadioButton
+    Friend WithEvents UiRadioButton4 As SlideUI.UIRadioButton
+    Friend WithEvents UiRadioButton3 As SlideUI.UIRadioButton
+    Friend WithEvents UiRadioButton2 As SlideUI.UIRadioButton
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents UiPictureBox3 As SlideUI.UIPictureBox
+    Friend WithEvents UiLabel1 As SlideUI.UILabel
+    Friend WithEvents UiPictureBox2 As SlideUI.UIPictureBox
+    Friend WithEvents UiPictureBox1 As SlideUI.UIPictureBox
+    Friend WithEvents UiLabel2 As SlideUI.UILabel
+    Friend WithEvents UiPictureBox4 As SlideUI.UIPictureBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents UiPictureBox6 As SlideUI.UIPictureBox
+    Friend WithEvents UiPictureBox5 As SlideUI.UIPictureBox
+    Friend WithEvents UiLabel4 As SlideUI.UILabel
+    Friend WithEvents UiLabel3 As SlideUI.UILabel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents UiButton1 As SlideUI.UIButton
+    Friend WithEvents UiListItem12 As SlideUI.UIListItem
+    Friend WithEvents UiListItem13 As SlideUI.UIListItem
+    Friend WithEvents UiListItem14 As SlideUI.UIListItem
+    Friend WithEvents UiListItem15 As SlideUI.UIListItem
+    Friend WithEvents UiListItem16 As SlideUI.UIListItem
+    Friend WithEvents UiListItem17 As SlideUI.UIListItem
+    Friend WithEvents UiListItem18 As SlideUI.UIListItem
+    Friend WithEvents UiListItem19 As SlideUI.UIListItem
+    Friend WithEvents UiListItem20 As SlideUI.UIListItem
+    Friend WithEvents UiPanel1 As SlideUI.UIPanel
+    Friend WithEvents UiLabel5 As SlideUI.UILabel
+    Friend WithEvents UiListItem21 As SlideUI.UIListItem
+End Class
