@@ -27,12 +27,12 @@ Partial Public Class Form1
         End If
 
         ' set.txt and imp.jpg are both looked up in this folder, and salva writes back to it.
-        dir = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        dir = Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath)
 
         ' set.txt must already exist here, or StreamReader throws and the form does not finish
         ' loading. Only the first line is read. If the file is empty, lin is Nothing, lingua
         ' matches no case and no radio button is checked.
-        Dim sr As New System.IO.StreamReader(dir + "\set.txt")
+        Dim sr As New System.IO.StreamReader(dir + "/set.txt")
         lin = sr.ReadLine()
         sr.Close()
         ' lin must be set before this call, because lingua only reads the field.
@@ -95,7 +95,7 @@ Partial Public Class Form1
     ''' is missing. Form1_Load reads the code back with ReadLine.
     ''' </summary>
     Private Sub salva()
-        Dim sw As New System.IO.StreamWriter(dir + "\set.txt")
+        Dim sw As New System.IO.StreamWriter(dir + "/set.txt")
         sw.Write(lin)
         sw.Close()
     End Sub
@@ -333,7 +333,7 @@ Partial Public Class Form1
     Private Sub UiListItem4_Click(sender As System.Object, e As System.EventArgs) Handles UiListItem4.Click
         ' The Bitmap constructor throws if imp.jpg is not in dir. The file stays open while the
         ' image is in use.
-        UiPictureBox5.BackgroundImage = New Bitmap(dir & "\imp.jpg")
+        UiPictureBox5.BackgroundImage = New Bitmap(dir & "/imp.jpg")
         ric = "imp"
 
         ' Each language sets the title separately. If lin holds no known code, UiLabel3 keeps

@@ -14,7 +14,7 @@ Private Sub UiListItem5_Click(ByVal sender As System.Object, ByVal e As System.E
 ' The Bitmap is built first, so a missing or unreadable file throws here before ric, the label or
 ' the page change. A failed click therefore leaves the previous selection in place. While this
 ' Bitmap lives, the file stays open and cannot be replaced on disk.
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\mar.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/mar.jpg")
 ' Kept equal to the file base name on the line above; changing one without the other breaks that
 ' pairing.
 ric = "mar"
@@ -32,7 +32,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem6.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\marin.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/marin.jpg")
 ric = "marin"
 If lin = "it" Then UiLabel3.Text = "Pizza Marinara"
 If lin = "in" Then UiLabel3.Text = "Pizza Marinara"
@@ -44,7 +44,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem7.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\fdmar.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/fdmar.jpg")
 ric = "fdmar"
 If lin = "it" Then UiLabel3.Text = "Pizza ai frutti di mare"
 If lin = "in" Then UiLabel3.Text = "Pizza Seafood"
@@ -56,7 +56,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem8.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\carcio.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/carcio.jpg")
 ric = "carcio"
 If lin = "it" Then UiLabel3.Text = "Pizza ai carciofi"
 If lin = "in" Then UiLabel3.Text = "Pizza with artichokes"
@@ -68,7 +68,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem9.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\prosc.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/prosc.jpg")
 ric = "prosc"
 If lin = "it" Then UiLabel3.Text = "Pizza al prosciutto"
 If lin = "in" Then UiLabel3.Text = "Pizza with ham"
@@ -80,7 +80,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem10.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\peper.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/peper.jpg")
 ric = "peper"
 If lin = "it" Then UiLabel3.Text = "Pizza ai peperoni"
 If lin = "in" Then UiLabel3.Text = "Pizza with peppers"
@@ -92,7 +92,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem11.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\pomruc.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/pomruc.jpg")
 ric = "pomruc"
 If lin = "it" Then UiLabel3.Text = "Pizza pomodorini e rucola"
 If lin = "in" Then UiLabel3.Text = "Pizza cherry tomatoes and arugula"
@@ -104,7 +104,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem12.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\capric.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/capric.jpg")
 ric = "capric"
 If lin = "it" Then UiLabel3.Text = "Pizza capricciosa"
 If lin = "in" Then UiLabel3.Text = "Pizza capricious"
@@ -116,7 +116,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem13.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\roman.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/roman.jpg")
 ric = "roman"
 If lin = "it" Then UiLabel3.Text = "Pizza Romana"
 If lin = "in" Then UiLabel3.Text = "Pizza Roman"
@@ -128,7 +128,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem14.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\vegetar.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/vegetar.jpg")
 ric = "vegetar"
 If lin = "it" Then UiLabel3.Text = "Pizza vegetariana"
 If lin = "in" Then UiLabel3.Text = "Pizza vegetarian"
@@ -140,7 +140,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem15.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\4form.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/4form.jpg")
 ric = "4form"
 If lin = "it" Then UiLabel3.Text = "Pizza 4 formaggi"
 If lin = "in" Then UiLabel3.Text = "Pizza 4 cheese"
@@ -152,7 +152,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem16.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\pata.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/pata.jpg")
 ric = "pata"
 If lin = "it" Then UiLabel3.Text = "Pizza con patate"
 If lin = "in" Then UiLabel3.Text = "Pizza with potatoes"
@@ -164,7 +164,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem17.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\wurst.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/wurst.jpg")
 ric = "wurst"
 If lin = "it" Then UiLabel3.Text = "Pizza con wurstel"
 If lin = "in" Then UiLabel3.Text = "Pizza with sausage"
@@ -176,7 +176,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem18.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\4stag.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/4stag.jpg")
 ric = "4stag"
 If lin = "it" Then UiLabel3.Text = "Pizza 4 stagioni"
 If lin = "in" Then UiLabel3.Text = "Pizza 4 Seasons"
@@ -188,7 +188,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem19.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\pugl.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/pugl.jpg")
 ric = "pugl"
 If lin = "it" Then UiLabel3.Text = "Pizza Pugliese"
 If lin = "in" Then UiLabel3.Text = "with tuna and onions"
@@ -200,7 +200,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem20.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\diav.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/diav.jpg")
 ric = "diav"
 If lin = "it" Then UiLabel3.Text = "Pizza alla diavola"
 If lin = "in" Then UiLabel3.Text = "Pizza devil"
@@ -212,7 +212,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem21.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\profung.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/profung.jpg")
 ric = "profung"
 If lin = "it" Then UiLabel3.Text = "Pizza prsciutto e funghi"
 If lin = "in" Then UiLabel3.Text = "Pizza ham and mushrooms"
@@ -224,7 +224,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem22.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\speck.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/speck.jpg")
 ric = "speck"
 If lin = "it" Then UiLabel3.Text = "Pizza con Speck"
 If lin = "in" Then UiLabel3.Text = "Pizza with Speck"
@@ -236,7 +236,7 @@ UiPages1.SelectedPage = 3
 End Sub
 
 Private Sub UiListItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem23.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\parma.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/parma.jpg")
 ric = "parma"
 If lin = "it" Then UiLabel3.Text = "Pizza Parma"
 If lin = "in" Then UiLabel3.Text = "Pizza with Parma ham"
@@ -252,7 +252,7 @@ End Sub
 ''' name, while still setting ric to "napo" like the other items.
 ''' </summary>
 Private Sub UiListItem24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UiListItem24.Click
-UiPictureBox5.BackgroundImage = New Bitmap(dir & "\napo.jpg")
+UiPictureBox5.BackgroundImage = New Bitmap(dir & "/napo.jpg")
 ric = "napo"
 If lin = "it" Then UiLabel3.Text = "Storia della pizza"
 If lin = "in" Then UiLabel3.Text = "History of pizza"
