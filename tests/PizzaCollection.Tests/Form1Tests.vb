@@ -172,6 +172,16 @@ Public Class Form1Tests
         Assert.False(form.Panel1.Visible)
     End Sub
 
+    <Fact>
+    Public Sub EnglishPepperRecipeListsEachPepperOnItsOwnLine()
+        Dim form = Start("in")
+        Tap(form.UiListItem10)
+
+        Tap(form.UiPictureBox5)
+
+        Assert.Contains("Yellow pepper - 2" & vbCrLf & "Red pepper - 2" & vbCrLf & "Green pepper - 2" & vbCrLf & "Salt", form.TextBox1.Text)
+    End Sub
+
     <Theory>
     <InlineData(1, "it", "LINGUA")>
     <InlineData(2, "in", "LANGUAGE")>
