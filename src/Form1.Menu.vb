@@ -53,8 +53,6 @@ Partial Public Class Form1
             Case "bassa"
                 Dim altezzaform As Double = Me.Width / 240
                 Dim altezzapic As Double = Me.Height / 320
-                Dim larghezzaform As Double = Me.Width / 320
-                Dim larghezzapic As Double = Me.Height / 240
                 ' Orientation comes from the screen bounds, not the form size. In landscape only
                 ' UiPanel1 is shown over everything, and the portrait controls are not moved.
                 If Screen.PrimaryScreen.Bounds.Height > Screen.PrimaryScreen.Bounds.Width Then
@@ -74,8 +72,6 @@ Partial Public Class Form1
                 ' The "alta" design height is 400 instead of 320, so the same controls get their
                 ' own y values below. A 480x800 screen in portrait gives factors of 2 and 2.
                 Dim altezzapic As Double = Me.Height / 400
-                Dim larghezzaform As Double = Me.Width / 400
-                Dim larghezzapic As Double = Me.Height / 240
                 If Screen.PrimaryScreen.Bounds.Height > Screen.PrimaryScreen.Bounds.Width Then
                     UiPanel1.Visible = False
                     UiPictureBox3.Location = New Point(7 * altezzaform, 351 * altezzapic)
