@@ -31,7 +31,7 @@ Partial Public Class Form1
 
         ' set.txt must already exist here, or StreamReader throws and the form does not finish
         ' loading. Only the first line is read. If the file is empty, lin is Nothing, lingua
-        ' matches no case and no radio button is checked.
+        ' matches no case and the radio buttons stay as designed.
         Dim sr As New System.IO.StreamReader(dir + "/set.txt")
         lin = sr.ReadLine()
         sr.Close()
@@ -274,8 +274,8 @@ Partial Public Class Form1
         UiPages1.SelectedPage = 2
     End Sub
     Private Sub UiButton1_Click_1(sender As System.Object, e As System.EventArgs) Handles UiButton1.Click
-        ' Hides the panel that Form1_Load docked over the whole form. Nothing in this form shows
-        ' it again.
+        ' Hides the recipe panel that Form1_Load docked over the whole form; tapping the photo
+        ' shows it again.
         Panel1.Visible = False
     End Sub
     ''' <summary>

@@ -18,8 +18,7 @@ UiPictureBox5.BackgroundImage = New Bitmap(dir & "/mar.jpg")
 ' Kept equal to the file base name on the line above; changing one without the other breaks that
 ' pairing.
 ric = "mar"
-' These are separate If lines rather than ElseIf. Since the codes are distinct, at most one of
-' them matches. Here the same name is used for all five codes.
+' Here the same name is used for all five codes.
 If lin = "it" Then UiLabel3.Text = "Pizza Margherita"
 If lin = "in" Then UiLabel3.Text = "Pizza Margherita"
 If lin = "fr" Then UiLabel3.Text = "Pizza Margherita"

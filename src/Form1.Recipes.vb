@@ -11,15 +11,12 @@ Partial Public Class Form1
         ' or lin matches nothing, and TextBox1 then keeps whatever text it held before.
         Panel1.Visible = True
         ' There is no Case Else. A ric of Nothing or "" matches no label, because no label is
-        ' empty, so TextBox1 is left unchanged. Labels such as "4form" and "4stag" are plain
-        ' strings, so only that exact text selects them.
+        ' empty, so TextBox1 is left unchanged.
         Select Case ric
             ' This Case is the dough that every other recipe starts from. The other methods begin
             ' by dividing "the dough" into four, so their amounts assume one batch of this one.
             ' Worked number: 500 g flour split four ways is 125 g of flour per pizza.
             Case "imp"
-                ' The five If blocks are separate tests, not ElseIf. lin holds one value, so at
-                ' most one block assigns, and the order of the blocks does not change the result.
                 If lin = "it" Then
                     ' Every recipe text follows one layout: a header line, a blank line, one "name
                     ' - amount" line per ingredient, a blank line, then the whole method as one
@@ -29,9 +26,6 @@ Partial Public Class Form1
                 End If
                 ' Same layout and amounts as the branch above, in English.
                 If lin = "in" Then
-                    ' An apostrophe inside a string literal is an ordinary character and does not
-                    ' start a comment. A double quote inside a literal would have to be written as
-                    ' two double quotes.
                     TextBox1.Text = "DOSE x 4" & vbCrLf & vbCrLf & "Flour - 500 g" & vbCrLf & "Dry yeast granules - 7 g" & vbCrLf & "Warm water - ~300 ml" & vbCrLf & "Salt - 2 pinches" & vbCrLf & "Sugar - 2 teaspoons" & vbCrLf & "Extra virgin olive oil - 4 tbsp" & vbCrLf & vbCrLf &
                     "Pour the flour on a pastry board or work surface. Dissolve the yeast, before working with the flour, using half a cup of warm water that is also added salt and sugar. Add flour in the center of the yeast dissolved in its water and then oil. Begin to incorporate the flour to the ingredients in the center, adding the warm water from hand to hand. We must get a soft, smooth and easy to work. Knead vigorously until it comes off all traces of dough from her fingers. The dough should be soft at this point but also elastic. Reduce it to a ball trying to leave an air bubble inside, sprinkle with flour, cover with a towel and let rise in a warm place for about 2 hours or at least until the dough doubles in volume."
                 End If

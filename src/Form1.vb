@@ -3,8 +3,8 @@ Partial Public Class Form1
     Inherits SlideUI.UIForm
 
     ''' <summary>
-    ''' Set by the caller; any value left unset stays Nothing, so code that reads these must allow
-    ''' for that.
+    ''' Set by the form itself: lin is the language code, dir the program's folder, ric the photo on
+    ''' show and riso the screen class ("bassa" or "alta"). Each stays Nothing until it is set.
     ''' </summary>
     Public lin, dir, ric, riso As String
 
